@@ -11,8 +11,9 @@ Public Class GetMACUI
         Dim Mac As String = gmac.GetMACStringHex(gmac.GetMacAddress(Me.IP))
         Dim lvs As New System.Windows.Forms.ListViewItem.ListViewSubItem
         lvs.Text = Mac
-        ' Added even when the lookup fails, so every item gets subitem 1.
-        lvi.SubItems.Add(lvs)
+        ' Added even when the lookup fails, so every item gets subitem 1. The item belongs to the
+        ' list's thread, so the change is made there.
+        lvi.ListView.Invoke(New MethodInvoker(Sub() lvi.SubItems.Add(lvs)))
         Threading.Interlocked.Increment(tc.Tc)
 
     End Sub

@@ -48,15 +48,15 @@ Partial Public Class Form1
     Friend WithEvents Label34 As System.Windows.Forms.Label
     Friend WithEvents Label37 As System.Windows.Forms.Label
 
-    Private Sub PictureBox5_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox5_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox5.MouseLeave
         Me.Cursor = Cursors.Arrow
     End Sub
 
-    Private Sub PictureBox6_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox6_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox6.MouseHover
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub PictureBox6_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox6_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox6.MouseLeave
         Me.Cursor = Cursors.Arrow
     End Sub
 
@@ -84,9 +84,10 @@ Partial Public Class Form1
         Timer1.Interval = 1000
         Timer1.Start()
 
-        ' This always reads the C: drive. Sizes are divided by 1,000,000, so they are decimal
-        ' megabytes: 250,059,350,016 bytes shows as 250,059.35 MB.
-        Dim driveinfo As New System.IO.DriveInfo("c:")
+        ' This reads the system drive, which the SystemDrive setting names (C: on Windows). Sizes
+        ' are divided by 1,000,000, so they are decimal megabytes: 250,059,350,016 bytes shows as
+        ' 250,059.35 MB.
+        Dim driveinfo As New System.IO.DriveInfo(Environment.GetEnvironmentVariable("SystemDrive"))
 
         HD1.Text = FormatNumber(driveinfo.TotalFreeSpace / 1000000, 2) & " " & "MB"
         HD2.Text = FormatNumber(driveinfo.TotalSize / 1000000, 2) & " " & "MB"
@@ -129,7 +130,7 @@ Partial Public Class Form1
         Form2.Show()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         'This segment of code deals with displaying memory info and warnings status
         PhysicalMemory.Text = FormatNumber(My.Computer.Info.TotalPhysicalMemory / 1000000, 2) & " " & "MB"
         VirtualMemory.Text = FormatNumber(My.Computer.Info.TotalVirtualMemory / 1000000, 2) & " " & "MB"
@@ -222,11 +223,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         System.Diagnostics.Process.Start("msinfo32")
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         System.Diagnostics.Process.Start("taskmgr")
     End Sub
 
@@ -238,7 +239,7 @@ Partial Public Class Form1
         System.Diagnostics.Process.Start("msinfo32")
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' If the executable is missing, Process.Start throws and no timestamp is written.
         System.Diagnostics.Process.Start("IECleaner.exe")
         Dim Path As String = "IECleaner.txt"
@@ -254,7 +255,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         System.Diagnostics.Process.Start("CookieCleaner.exe")
         Dim Path As String = "CookieCleaner.txt"
         If IO.File.Exists(Path) = True Then
@@ -264,7 +265,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         System.Diagnostics.Process.Start("HistoryCleaner.exe")
         Dim Path As String = "HistoryCleaner.txt"
         If IO.File.Exists(Path) = True Then
@@ -274,7 +275,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         System.Diagnostics.Process.Start("PaintCleaner.exe")
         Dim Path As String = "PaintCleaner.txt"
         If IO.File.Exists(Path) = True Then
@@ -284,7 +285,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         System.Diagnostics.Process.Start("UserCleaner.exe")
         Dim Path As String = "UserCleaner.txt"
         If IO.File.Exists(Path) = True Then
@@ -294,7 +295,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         System.Diagnostics.Process.Start("AllCleaner.exe")
         Dim Path As String = "AllCleaner.txt"
         If IO.File.Exists(Path) = True Then
@@ -304,7 +305,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         System.Diagnostics.Process.Start("RegistryCleaner.exe")
         Dim Path As String = "RegistryCleaner.txt"
         If IO.File.Exists(Path) = True Then
@@ -314,11 +315,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         System.Diagnostics.Process.Start("regedit.exe")
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         System.Diagnostics.Process.Start("SecureEraser.exe")
         Dim Path As String = "SecureEraser.txt"
         If IO.File.Exists(Path) = True Then
@@ -328,7 +329,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         Dim Response As DialogResult
         Response = MessageBox.Show("An internal tool from Microsoft Windows will be launched. Please click OK to continue.", "PC House Keeper 2012", MessageBoxButtons.OKCancel)
         If Response = Windows.Forms.DialogResult.OK Then
@@ -336,7 +337,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         Dim Response As DialogResult
         Response = MessageBox.Show("An external tool from Microsoft's Windows SysInternals Suite will be launched. Please click OK to continue.", "PC House Keeper 2012", MessageBoxButtons.OKCancel)
         If Response = Windows.Forms.DialogResult.OK Then
@@ -346,7 +347,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         Dim Response As DialogResult
         Response = MessageBox.Show("An internal tool from Microsoft Windows will be launched. Please click OK to continue.", "PC House Keeper 2012", MessageBoxButtons.OKCancel)
         If Response = Windows.Forms.DialogResult.OK Then
@@ -355,7 +356,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Dim Response As DialogResult
         Response = MessageBox.Show("An external tool from Microsoft's Windows SysInternals Suite will be launched. Please click OK to continue.", "PC House Keeper 2012", MessageBoxButtons.OKCancel)
         If Response = Windows.Forms.DialogResult.OK Then
@@ -363,7 +364,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         Dim Response As DialogResult
         Response = MessageBox.Show("An external tool from Microsoft's Windows SysInternals Suite will be launched. Please click OK to continue.", "PC House Keeper 2012", MessageBoxButtons.OKCancel)
         If Response = Windows.Forms.DialogResult.OK Then
@@ -371,11 +372,11 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
         System.Diagnostics.Process.Start("StartupManager.exe")
     End Sub
 
-    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
         Dim Response As DialogResult
         Response = MessageBox.Show("An internal tool from Microsoft Windows will be launched. Please click OK to continue.", "PC House Keeper 2012", MessageBoxButtons.OKCancel)
         If Response = Windows.Forms.DialogResult.OK Then
@@ -385,7 +386,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         Dim Response As DialogResult
         Response = MessageBox.Show("An internal tool from Microsoft Windows will be launched. Please click OK to continue.", "PC House Keeper 2012", MessageBoxButtons.OKCancel)
         If Response = Windows.Forms.DialogResult.OK Then
@@ -393,19 +394,19 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
         System.Diagnostics.Process.Start("MACScanner.exe")
     End Sub
 
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         System.Diagnostics.Process.Start("IPScanner.exe")
     End Sub
 
-    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         System.Diagnostics.Process.Start("MACChanger.exe")
     End Sub
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         Dim Response As DialogResult
         Response = MessageBox.Show("An external tool from Microsoft's Windows SysInternals Suite will be launched. Please click OK to continue.", "PC House Keeper 2012", MessageBoxButtons.OKCancel)
         If Response = Windows.Forms.DialogResult.OK Then
@@ -413,15 +414,53 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         System.Diagnostics.Process.Start("http://www.vendor.example")
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         System.Diagnostics.Process.Start("http://www.vendor.example/logonchangerpro.html")
     End Sub
 
-    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' The six screens lie at the same place; only the one chosen with the picture buttons on the
+    ''' left is visible.
+    ''' </summary>
+    Private Sub ShowScreen(ByVal Screen As TabControl)
+        For Each Tab As TabControl In {TabControl1, TabControl2, TabControl3, TabControl4, TabControl5, TabControl6}
+            Tab.Visible = Tab Is Screen
+        Next
+    End Sub
+
+    Private Sub LoadHomeScreen()
+        ShowScreen(TabControl1)
+    End Sub
+
+    Private Sub PictureBox1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
+        LoadHomeScreen()
+    End Sub
+
+    Private Sub PictureBox2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox2.Click
+        ShowScreen(TabControl2)
+    End Sub
+
+    Private Sub PictureBox3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
+        ShowScreen(TabControl3)
+    End Sub
+
+    Private Sub PictureBox4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
+        ShowScreen(TabControl4)
+    End Sub
+
+    Private Sub PictureBox5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
+        ShowScreen(TabControl5)
+    End Sub
+
+    Private Sub PictureBox6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox6.Click
+        ShowScreen(TabControl6)
+    End Sub
+
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
         ' Through the default instance, a companion window that was closed is recreated on access
         ' and then updated by the next tick.
         Form2.Show()
