@@ -24,6 +24,7 @@ Public Class HouseKeeperRunning
         Start.WorkingDirectory = Folder
         Start.EnvironmentVariables("SystemDrive") = "/"
         HouseKeeper = Process.Start(Start)
+        WaitFor(Function() Process.GetProcessesByName("PC House Keeper 2012").Length > 0)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
