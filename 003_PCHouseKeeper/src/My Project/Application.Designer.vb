@@ -18,7 +18,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.PCHouseKeeper.Form1
+            Me.MainForm = Global.PC_House_Keeper.Form1
         End Sub
     End Class
 End Namespace

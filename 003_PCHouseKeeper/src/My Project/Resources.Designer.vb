@@ -11,7 +11,7 @@ Namespace My.Resources
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
-                    resourceMan = New Global.System.Resources.ResourceManager("PCHouseKeeper.Resources", GetType(Resources).Assembly)
+                    resourceMan = New Global.System.Resources.ResourceManager("PC_House_Keeper.Resources", GetType(Resources).Assembly)
                 End If
                 Return resourceMan
             End Get
