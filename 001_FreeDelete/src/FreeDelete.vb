@@ -102,6 +102,7 @@ Public Class FreeDelete
                 If CInt(I) = CInt((Archivo.Length / 100) * Contador) Then
                     Contador = Contador + 1
                     RaiseEvent Proceso(Contador)
+                    Application.DoEvents()
                 End If
             Next
             ' The buffer is written only after the fill loop completes, so a stop during filling
@@ -152,6 +153,7 @@ Public Class FreeDelete
                 If CInt(I) = CInt((Archivo.Length / 100) * Contador) Then
                     Contador = Contador + 1
                     RaiseEvent Proceso(Contador)
+                    Application.DoEvents()
                 End If
             Next
             EscribeBuffer(Ruta, ByteArray)
@@ -194,6 +196,7 @@ Public Class FreeDelete
                 If CInt(I) = CInt((Archivo.Length / 100) * Contador) Then
                     Contador = Contador + 1
                     RaiseEvent Proceso(Contador)
+                    Application.DoEvents()
                 End If
             Next
             EscribeBuffer(Ruta, ByteArray)
@@ -250,6 +253,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 3 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -269,6 +273,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 3 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -286,6 +291,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 3 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -339,6 +345,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 3 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -356,6 +363,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 3 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -416,6 +424,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 3 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -433,6 +442,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 3 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -450,6 +460,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 3 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -510,6 +521,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 3 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -527,6 +539,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 3 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -583,6 +596,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -600,6 +614,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -617,6 +632,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -634,6 +650,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -651,6 +668,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -668,6 +686,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -685,6 +704,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -738,6 +758,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -755,6 +776,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -772,6 +794,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -789,6 +812,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -806,6 +830,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -823,6 +848,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -882,6 +908,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -899,6 +926,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -932,6 +960,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -949,6 +978,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -1007,6 +1037,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -1024,6 +1055,7 @@ Public Class FreeDelete
                             If CInt(I) = CInt(Archivo.Length / (100 / 7 * X) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         EscribeBuffer(Ruta, ByteArray)
@@ -1120,6 +1152,7 @@ Public Class FreeDelete
                             If CInt(X) = CInt((Archivo.Length / (10 * I)) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         X = 0
@@ -1137,6 +1170,7 @@ Public Class FreeDelete
                             If CInt(X) = CInt((Archivo.Length / (10 * I)) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         X = 0
@@ -1167,6 +1201,7 @@ Public Class FreeDelete
                             If CInt(X) = CInt((Archivo.Length / (10 * I)) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         X = 0
@@ -1198,6 +1233,7 @@ Public Class FreeDelete
                             If CInt(X) = CInt((Archivo.Length / (10 * I)) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         X = 0
@@ -1226,6 +1262,7 @@ Public Class FreeDelete
                             If CInt(X) = CInt((Archivo.Length / (10 * I)) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         X = 0
@@ -1244,6 +1281,7 @@ Public Class FreeDelete
                             If CInt(X) = CInt((Archivo.Length / (10 * I)) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         X = 0
@@ -1261,6 +1299,7 @@ Public Class FreeDelete
                             If CInt(X) = CInt((Archivo.Length / (10 * I)) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         X = 0
@@ -1278,6 +1317,7 @@ Public Class FreeDelete
                             If CInt(X) = CInt((Archivo.Length / (10 * I)) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         X = 0
@@ -1295,6 +1335,7 @@ Public Class FreeDelete
                             If CInt(X) = CInt((Archivo.Length / (10 * I)) * Contador) Then
                                 Contador = Contador + 1
                                 RaiseEvent Proceso(Contador)
+                                Application.DoEvents()
                             End If
                         Next
                         X = 0
@@ -1362,6 +1403,7 @@ Public Class FreeDelete
                             If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
                                 uA = uA + 1
                                 RaiseEvent Proceso(uA)
+                                Application.DoEvents()
                             End If
                         Next
                         uE = 0
@@ -1379,6 +1421,7 @@ Public Class FreeDelete
                             If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
                                 uA = uA + 1
                                 RaiseEvent Proceso(uA)
+                                Application.DoEvents()
                             End If
                         Next
                         uE = 0
@@ -1406,6 +1449,7 @@ Public Class FreeDelete
                             If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
                                 uA = uA + 1
                                 RaiseEvent Proceso(uA)
+                                Application.DoEvents()
                             End If
                         Next
                         uE = 0
@@ -1442,6 +1486,7 @@ Public Class FreeDelete
                             If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
                                 uA = uA + 1
                                 RaiseEvent Proceso(uA)
+                                Application.DoEvents()
                             End If
                         Next
                         uE = 0
@@ -1472,6 +1517,7 @@ Public Class FreeDelete
                             If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
                                 uA = uA + 1
                                 RaiseEvent Proceso(uA)
+                                Application.DoEvents()
                             End If
                         Next
                         uE = 0
@@ -1494,6 +1540,7 @@ Public Class FreeDelete
                             If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
                                 uA = uA + 1
                                 RaiseEvent Proceso(uA)
+                                Application.DoEvents()
                             End If
                         Next
                         uE = 0
@@ -1518,6 +1565,7 @@ Public Class FreeDelete
                             If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
                                 uA = uA + 1
                                 RaiseEvent Proceso(uA)
+                                Application.DoEvents()
                             End If
                         Next
                         uE = 0
@@ -1536,6 +1584,7 @@ Public Class FreeDelete
                             If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
                                 uA = uA + 1
                                 RaiseEvent Proceso(uA)
+                                Application.DoEvents()
                             End If
                         Next
                         uE = 0
@@ -1590,6 +1639,7 @@ Public Class FreeDelete
                             If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
                                 uA = uA + 1
                                 RaiseEvent Proceso(uA)
+                                Application.DoEvents()
                             End If
                         Next
                         uE = 0
@@ -1620,6 +1670,7 @@ Public Class FreeDelete
                             If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
                                 uA = uA + 1
                                 RaiseEvent Proceso(uA)
+                                Application.DoEvents()
                             End If
                         Next
                         uE = 0
@@ -1648,6 +1699,7 @@ Public Class FreeDelete
                             If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
                                 uA = uA + 1
                                 RaiseEvent Proceso(uA)
+                                Application.DoEvents()
                             End If
                         Next
                         uE = 0
@@ -1701,7 +1753,7 @@ Public Class FreeDelete
         ' For an empty file Buffer has no elements, so nothing is written and the call still
         ' succeeds.
         Escribe.Write(Buffer, 0, Buffer.Length)
-        Escribe.Flush()
+        Escribe.Flush(True)
         ' The handle must be released here. The next pass opens the file again with
         ' FileShare.None, and DeleteFile runs right after the last pass.
         Escribe.Close()
@@ -1731,6 +1783,7 @@ Public Class FreeDelete
             If CInt(I) = CInt((Archivo.Length / (100 / Total * Current)) * A) Then
                 A = A + 1
                 RaiseEvent Proceso(A)
+                Application.DoEvents()
             End If
         Next
         If Parar Then
@@ -1757,7 +1810,7 @@ Public Class FreeDelete
     End Function
 
     Private Function RandomByte(Optional ByVal Minimo As Byte = 0, Optional ByVal Maximo As Byte = 255) As Byte
-        Return Aleatorio.Next(Minimo, Maximo)
+        Return Aleatorio.Next(Minimo, Maximo + 1)
     End Function
 
 #End Region

@@ -96,6 +96,24 @@ Public Class FreeDeleteTests
         Assert.True(IO.File.Exists(Path))
     End Sub
 
+    ''' <summary>
+    ''' A stop clicked on the form reaches the wipe as a queued message; this one is queued at the
+    ''' fill's first checkpoint, and the wipe must handle it before the pass is written.
+    ''' </summary>
+    <Fact>
+    Public Sub AStopQueuedOnTheFormDuringTheFillCancelsTheWipe()
+        NewFile(1000)
+        Using Window As New Windows.Forms.Form()
+            Dim Created As IntPtr = Window.Handle
+            Dim Wipe As Free_Delete.FreeDelete = Watched()
+            AddHandler Wipe.Proceso, Sub(Current) If Current = 2 Then Window.BeginInvoke(New Windows.Forms.MethodInvoker(Sub() Free_Delete.FreeDelete.Parar = True))
+            Wipe.Simple(Path)
+        End Using
+        Assert.Equal("Cancelado", Events.Last())
+        Assert.DoesNotContain("Fin", Events)
+        Assert.True(IO.File.Exists(Path))
+    End Sub
+
     <Fact>
     Public Sub AMissingFileRaisesErrorProcesoAndNothingReachesTheCaller()
         Watched().Gutmann(Path)
