@@ -17,7 +17,7 @@ Public Class API
     Public Const RESOURCETYPE_ANY As Integer = 0
     Public Const RESOURCETYPE_DISK As Integer = 1
     Public Const RESOURCETYPE_PRINT As Integer = 2
-    Public Const RESOURCETYPE_UNKNOWN As Integer = &HFFFF
+    Public Const RESOURCETYPE_UNKNOWN As Integer = &HFFFFFFFF
     Public Const RESOURCEUSAGE_ALL As Integer = 0
     Public Const RESOURCEUSAGE_CONNECTABLE As Integer = 1
     Public Const RESOURCEUSAGE_CONTAINER As Integer = 2
