@@ -1368,358 +1368,359 @@ Public Class FreeDelete
     ''' </remarks>
     Public Sub Gutmann(ByVal Ruta As String)
         Try
-            Dim uA As Byte = 1
-            Dim uB As Byte = 0
-            Dim uC As Byte = 1
-            Dim aA As Byte()
-            Dim aB As Byte()
-            Dim aC As Byte()
-            Dim uE As Long
+            Dim Contador As Byte = 1
+            Dim Relleno As Byte = 0
+            Dim Patrón As Byte = 1
+            Dim Pasada7 As Byte()
+            Dim Pasada8 As Byte()
+            Dim Pasada9 As Byte()
+            Dim I As Long
             RaiseEvent Proceso(0)
             Application.DoEvents()
-            ' uD is the pass number and uE the byte index. uA is the progress counter, uB the
-            ' single-byte pattern of passes 10 to 25, and uC the position in the three-byte
+            ' X is the pass number and I the byte index. Contador is the progress counter, Relleno
+            ' the single-byte pattern of passes 10 to 25, and Patrón the position in the three-byte
             ' rotations.
-            For uD As Byte = 1 To 35
-                Select Case uD
+            For X As Byte = 1 To 35
+                Select Case X
                     Case Is = 1, 2, 3, 4
                         ' ByteArray is not allocated before pass 1; RandomBuffer allocates it, and
-                        ' uA starts counting here.
-                        If RandomBuffer(35, uD, uA) Then Exit Try
+                        ' Contador starts counting here.
+                        If RandomBuffer(35, X, Contador) Then Exit Try
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
                     Case Is = 5
 
-                        For uE = 0 To Archivo.Length - 1
-                            ByteArray(uE) = &H55
+                        For I = 0 To Archivo.Length - 1
+                            ByteArray(I) = &H55
                             While Pausa
                                 Application.DoEvents()
                             End While
                             If Parar Then Exit Try
-                            ' With 35 passes the step for pass uD is Length / (100 / 35 * uD). For
+                            ' With 35 passes the step for pass X is Length / (100 / 35 * X). For
                             ' a 3500-byte file that is 1225 bytes in pass 1 and 35 bytes in pass
-                            ' 35. uA is shared with the RandomBuffer passes, which advance it the
-                            ' same way.
-                            If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
-                                uA = uA + 1
-                                RaiseEvent Proceso(uA)
+                            ' 35. Contador is shared with the RandomBuffer passes, which advance it
+                            ' the same way.
+                            If CInt(I) = CInt(Archivo.Length / (100 / 35 * X) * Contador) Then
+                                Contador = Contador + 1
+                                RaiseEvent Proceso(Contador)
                                 Application.DoEvents()
                             End If
                         Next
-                        uE = 0
+                        I = 0
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
 
                     Case Is = 6
 
-                        For uE = 0 To Archivo.Length - 1
-                            ByteArray(uE) = &HAA
+                        For I = 0 To Archivo.Length - 1
+                            ByteArray(I) = &HAA
                             While Pausa
                                 Application.DoEvents()
                             End While
                             If Parar Then Exit Try
-                            If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
-                                uA = uA + 1
-                                RaiseEvent Proceso(uA)
+                            If CInt(I) = CInt(Archivo.Length / (100 / 35 * X) * Contador) Then
+                                Contador = Contador + 1
+                                RaiseEvent Proceso(Contador)
                                 Application.DoEvents()
                             End If
                         Next
-                        uE = 0
+                        I = 0
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
 
                     Case Is = 7
 
-                        For uE = 0 To Archivo.Length - 1
-                            Select Case uC
+                        For I = 0 To Archivo.Length - 1
+                            Select Case Patrón
                                 Case Is = 1
-                                    ByteArray(uE) = &H92
-                                    uC = 2
+                                    ByteArray(I) = &H92
+                                    Patrón = 2
                                 Case Is = 2
-                                    ByteArray(uE) = &H49
-                                    uC = 3
+                                    ByteArray(I) = &H49
+                                    Patrón = 3
                                 Case Is = 3
-                                    ByteArray(uE) = &H24
-                                    uC = 1
+                                    ByteArray(I) = &H24
+                                    Patrón = 1
                             End Select
                             While Pausa
                                 Application.DoEvents()
                             End While
                             If Parar Then Exit Try
-                            If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
-                                uA = uA + 1
-                                RaiseEvent Proceso(uA)
+                            If CInt(I) = CInt(Archivo.Length / (100 / 35 * X) * Contador) Then
+                                Contador = Contador + 1
+                                RaiseEvent Proceso(Contador)
                                 Application.DoEvents()
                             End If
                         Next
-                        uE = 0
-                        ' uC goes back to 1 so the next three-byte pass starts at its own first
+                        I = 0
+                        ' Patrón goes back to 1 so the next three-byte pass starts at its own first
                         ' case. Passes 7, 8 and 9 rotate the same three bytes one step apart. Byte
                         ' 0 is &H92, &H49 and &H24 in turn, and byte 1 is &H49, &H24 and &H92.
-                        uC = 1
-                        ' Passes 26, 27 and 28 write aA, aB and aC back unchanged. The three-byte
-                        ' pattern of this pass is copied here before ByteArray is replaced by a
-                        ' new array below.
-                        ReDim aA(0 To ByteArray.Length - 1)
-                        ByteArray.CopyTo(aA, 0)
+                        Patrón = 1
+                        ' Passes 26, 27 and 28 write Pasada7, Pasada8 and Pasada9 back unchanged.
+                        ' The three-byte pattern of this pass is copied here before ByteArray is
+                        ' replaced by a new array below.
+                        ReDim Pasada7(0 To ByteArray.Length - 1)
+                        ByteArray.CopyTo(Pasada7, 0)
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
 
                     Case Is = 8
 
-                        For uE = 0 To Archivo.Length - 1
-                            Select Case uC
+                        For I = 0 To Archivo.Length - 1
+                            Select Case Patrón
                                 Case Is = 1
-                                    ByteArray(uE) = &H49
-                                    uC = 2
+                                    ByteArray(I) = &H49
+                                    Patrón = 2
                                 Case Is = 2
-                                    ByteArray(uE) = &H24
-                                    uC = 3
+                                    ByteArray(I) = &H24
+                                    Patrón = 3
                                 Case Is = 3
-                                    ByteArray(uE) = &H92
-                                    uC = 1
+                                    ByteArray(I) = &H92
+                                    Patrón = 1
                             End Select
                             While Pausa
                                 Application.DoEvents()
                             End While
                             If Parar Then Exit Try
-                            If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
-                                uA = uA + 1
-                                RaiseEvent Proceso(uA)
+                            If CInt(I) = CInt(Archivo.Length / (100 / 35 * X) * Contador) Then
+                                Contador = Contador + 1
+                                RaiseEvent Proceso(Contador)
                                 Application.DoEvents()
                             End If
                         Next
-                        uE = 0
-                        uC = 1
-                        ReDim aB(0 To ByteArray.Length - 1)
-                        ByteArray.CopyTo(aB, 0)
+                        I = 0
+                        Patrón = 1
+                        ReDim Pasada8(0 To ByteArray.Length - 1)
+                        ByteArray.CopyTo(Pasada8, 0)
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
 
                     Case Is = 9
 
-                        For uE = 0 To Archivo.Length - 1
-                            Select Case uC
+                        For I = 0 To Archivo.Length - 1
+                            Select Case Patrón
                                 Case Is = 1
-                                    ByteArray(uE) = &H24
-                                    uC = 2
+                                    ByteArray(I) = &H24
+                                    Patrón = 2
                                 Case Is = 2
-                                    ByteArray(uE) = &H92
-                                    uC = 3
+                                    ByteArray(I) = &H92
+                                    Patrón = 3
                                 Case Is = 3
-                                    ByteArray(uE) = &H49
-                                    uC = 1
+                                    ByteArray(I) = &H49
+                                    Patrón = 1
                             End Select
                             While Pausa
                                 Application.DoEvents()
                             End While
                             If Parar Then Exit Try
-                            If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
-                                uA = uA + 1
-                                RaiseEvent Proceso(uA)
+                            If CInt(I) = CInt(Archivo.Length / (100 / 35 * X) * Contador) Then
+                                Contador = Contador + 1
+                                RaiseEvent Proceso(Contador)
                                 Application.DoEvents()
                             End If
                         Next
-                        uE = 0
-                        uC = 1
-                        ReDim aC(0 To ByteArray.Length - 1)
-                        ByteArray.CopyTo(aC, 0)
+                        I = 0
+                        Patrón = 1
+                        ReDim Pasada9(0 To ByteArray.Length - 1)
+                        ByteArray.CopyTo(Pasada9, 0)
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
 
                     Case Is = 10
 
-                        For uE = 0 To Archivo.Length - 1
-                            ' uB has not been incremented yet on pass 10, so this pass writes
+                        For I = 0 To Archivo.Length - 1
+                            ' Relleno has not been incremented yet on pass 10, so this pass writes
                             ' zeros.
-                            ByteArray(uE) = uB
+                            ByteArray(I) = Relleno
                             While Pausa
                                 Application.DoEvents()
                             End While
                             If Parar Then Exit Try
-                            If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
-                                uA = uA + 1
-                                RaiseEvent Proceso(uA)
+                            If CInt(I) = CInt(Archivo.Length / (100 / 35 * X) * Contador) Then
+                                Contador = Contador + 1
+                                RaiseEvent Proceso(Contador)
                                 Application.DoEvents()
                             End If
                         Next
-                        uE = 0
+                        I = 0
                         Application.DoEvents()
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        RaiseEvent Proceso(CType(100 / 35 * uD, Byte))
+                        RaiseEvent Proceso(CType(100 / 35 * X, Byte))
 
                     Case Is = 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23, 24
 
-                        ' uB is 0 on pass 10 and grows by &H11 on each later pass: &H11 on pass
+                        ' Relleno is 0 on pass 10 and grows by &H11 on each later pass: &H11 on pass
                         ' 11, &H22 on pass 12, and so on up to &HFF on pass 25. Passes 10 to 25
                         ' therefore write the sixteen single bytes &H00, &H11, ... &HFF, one per
                         ' pass.
-                        uB += &H11
-                        For uE = 0 To Archivo.Length - 1
-                            ByteArray(uE) = uB
+                        Relleno += &H11
+                        For I = 0 To Archivo.Length - 1
+                            ByteArray(I) = Relleno
                             While Pausa
                                 Application.DoEvents()
                             End While
                             If Parar Then Exit Try
-                            If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
-                                uA = uA + 1
-                                RaiseEvent Proceso(uA)
+                            If CInt(I) = CInt(Archivo.Length / (100 / 35 * X) * Contador) Then
+                                Contador = Contador + 1
+                                RaiseEvent Proceso(Contador)
                                 Application.DoEvents()
                             End If
                         Next
-                        uE = 0
+                        I = 0
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
 
                     Case Is = 25
 
-                        uB += &H11
-                        For uE = 0 To Archivo.Length - 1
-                            ByteArray(uE) = uB
+                        Relleno += &H11
+                        For I = 0 To Archivo.Length - 1
+                            ByteArray(I) = Relleno
                             While Pausa
                                 Application.DoEvents()
                             End While
                             If Parar Then Exit Try
-                            If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
-                                uA = uA + 1
-                                RaiseEvent Proceso(uA)
+                            If CInt(I) = CInt(Archivo.Length / (100 / 35 * X) * Contador) Then
+                                Contador = Contador + 1
+                                RaiseEvent Proceso(Contador)
                                 Application.DoEvents()
                             End If
                         Next
-                        uE = 0
+                        I = 0
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        ' uB is &HFF at this point, and one more addition of &H11 would not fit in
-                        ' a Byte. Any pass added after 25 that adds to uB relies on this reset to
-                        ' 0.
-                        uB = 0
+                        ' Relleno is &HFF at this point, and one more addition of &H11 would not
+                        ' fit in a Byte. Any pass added after 25 that adds to Relleno relies on this
+                        ' reset to 0.
+                        Relleno = 0
 
                     Case Is = 26
 
                         ' Passes 26 to 28 write a saved buffer with no fill loop. Progress is
-                        ' raised once per pass with a fixed value, and uA does not change.
+                        ' raised once per pass with a fixed value, and Contador does not change.
                         RaiseEvent Proceso(&H4A)
-                        EscribeBuffer(Ruta, aA)
+                        EscribeBuffer(Ruta, Pasada7)
                         ReDim ByteArray(Archivo.Length - 1)
 
                     Case Is = 27
 
                         RaiseEvent Proceso(&H4D)
-                        EscribeBuffer(Ruta, aB)
+                        EscribeBuffer(Ruta, Pasada8)
                         ReDim ByteArray(Archivo.Length - 1)
 
                     Case Is = 28
 
                         RaiseEvent Proceso(&H50)
-                        EscribeBuffer(Ruta, aC)
+                        EscribeBuffer(Ruta, Pasada9)
                         ReDim ByteArray(Archivo.Length - 1)
 
                     Case Is = 29
 
-                        ' Passes 26 to 28 left uA where pass 25 put it. It is set here before
+                        ' Passes 26 to 28 left Contador where pass 25 put it. It is set here before
                         ' counting resumes for pass 29.
-                        uA = 80
-                        For uE = 0 To Archivo.Length - 1
-                            Select Case uC
+                        Contador = 80
+                        For I = 0 To Archivo.Length - 1
+                            Select Case Patrón
                                 Case Is = 1
-                                    ByteArray(uE) = &H6D
-                                    uC = 2
+                                    ByteArray(I) = &H6D
+                                    Patrón = 2
                                 Case Is = 2
-                                    ByteArray(uE) = &HB6
-                                    uC = 3
+                                    ByteArray(I) = &HB6
+                                    Patrón = 3
                                 Case Is = 3
-                                    ByteArray(uE) = &HDB
-                                    uC = 1
+                                    ByteArray(I) = &HDB
+                                    Patrón = 1
                             End Select
                             While Pausa
                                 Application.DoEvents()
                             End While
                             If Parar Then Exit Try
-                            If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
-                                uA = uA + 1
-                                RaiseEvent Proceso(uA)
+                            If CInt(I) = CInt(Archivo.Length / (100 / 35 * X) * Contador) Then
+                                Contador = Contador + 1
+                                RaiseEvent Proceso(Contador)
                                 Application.DoEvents()
                             End If
                         Next
-                        uE = 0
-                        ' uC goes back to 1 for the next pass. Passes 29, 30 and 31 rotate &H6D,
-                        ' &HB6 and &HDB one step apart, so byte 0 is &H6D, &HB6 and &HDB in turn.
-                        uC = 1
+                        I = 0
+                        ' Patrón goes back to 1 for the next pass. Passes 29, 30 and 31 rotate
+                        ' &H6D, &HB6 and &HDB one step apart, so byte 0 is &H6D, &HB6 and &HDB in
+                        ' turn.
+                        Patrón = 1
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
 
                     Case Is = 30
 
-                        For uE = 0 To Archivo.Length - 1
-                            Select Case uC
+                        For I = 0 To Archivo.Length - 1
+                            Select Case Patrón
                                 Case Is = 1
-                                    ByteArray(uE) = &HB6
-                                    uC = 2
+                                    ByteArray(I) = &HB6
+                                    Patrón = 2
                                 Case Is = 2
-                                    ByteArray(uE) = &HDB
-                                    uC = 3
+                                    ByteArray(I) = &HDB
+                                    Patrón = 3
                                 Case Is = 3
-                                    ByteArray(uE) = &H6D
-                                    uC = 1
+                                    ByteArray(I) = &H6D
+                                    Patrón = 1
                             End Select
                             While Pausa
                                 Application.DoEvents()
                             End While
                             If Parar Then Exit Try
-                            If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
-                                uA = uA + 1
-                                RaiseEvent Proceso(uA)
+                            If CInt(I) = CInt(Archivo.Length / (100 / 35 * X) * Contador) Then
+                                Contador = Contador + 1
+                                RaiseEvent Proceso(Contador)
                                 Application.DoEvents()
                             End If
                         Next
-                        uE = 0
-                        uC = 1
+                        I = 0
+                        Patrón = 1
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
 
                     Case Is = 31
 
-                        For uE = 0 To Archivo.Length - 1
-                            Select Case uC
+                        For I = 0 To Archivo.Length - 1
+                            Select Case Patrón
                                 Case Is = 1
-                                    ByteArray(uE) = &HDB
-                                    uC = 2
+                                    ByteArray(I) = &HDB
+                                    Patrón = 2
                                 Case Is = 2
-                                    ByteArray(uE) = &H6D
-                                    uC = 3
+                                    ByteArray(I) = &H6D
+                                    Patrón = 3
                                 Case Is = 3
-                                    ByteArray(uE) = &HB6
-                                    uC = 1
+                                    ByteArray(I) = &HB6
+                                    Patrón = 1
                             End Select
                             While Pausa
                                 Application.DoEvents()
                             End While
                             If Parar Then Exit Try
-                            If CInt(uE) = CInt(Archivo.Length / (100 / 35 * uD) * uA) Then
-                                uA = uA + 1
-                                RaiseEvent Proceso(uA)
+                            If CInt(I) = CInt(Archivo.Length / (100 / 35 * X) * Contador) Then
+                                Contador = Contador + 1
+                                RaiseEvent Proceso(Contador)
                                 Application.DoEvents()
                             End If
                         Next
-                        uE = 0
-                        uC = 1
+                        I = 0
+                        Patrón = 1
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
 
                     ' There is no ReDim after these passes. RandomBuffer allocates a new buffer at
                     ' its start, and after pass 35 the buffer is released below.
                     Case Is = 32, 33, 34, 35
-                        If RandomBuffer(35, uD, uA) Then Exit Try
+                        If RandomBuffer(35, X, Contador) Then Exit Try
                         EscribeBuffer(Ruta, ByteArray)
 
                 End Select
             Next
-            uA = 0
+            Contador = 0
             ByteArray = Nothing
-            aA = Nothing
-            aB = Nothing
-            aC = Nothing
+            Pasada7 = Nothing
+            Pasada8 = Nothing
+            Pasada9 = Nothing
             My.Computer.FileSystem.DeleteFile(Ruta)
             Application.DoEvents()
             RaiseEvent Fin()
