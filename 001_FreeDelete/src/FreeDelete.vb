@@ -1762,11 +1762,11 @@ Public Class FreeDelete
 
     ''' <summary>
     ''' Fills ByteArray with a new random buffer the size of Archivo, replacing whatever array was
-    ''' there, so callers need no ReDim before calling it. A is the caller's progress counter and is
-    ''' passed ByRef so it keeps counting across passes. Returns True when Parar stopped the fill;
-    ''' the buffer is then only partly random, and callers leave without writing it.
+    ''' there, so callers need no ReDim before calling it. Contador is the caller's progress counter
+    ''' and is passed ByRef so it keeps counting across passes. Returns True when Parar stopped the
+    ''' fill; the buffer is then only partly random, and callers leave without writing it.
     ''' </summary>
-    Private Function RandomBuffer(ByVal Total As Integer, ByVal Current As Integer, ByRef A As Byte) As Boolean
+    Private Function RandomBuffer(ByVal Total As Integer, ByVal Current As Integer, ByRef Contador As Byte) As Boolean
         ReDim ByteArray(Archivo.Length - 1)
         For I As Long = 0 To Archivo.Length - 1
             ' Each call draws new bytes from the shared generator, so consecutive random passes
@@ -1777,13 +1777,13 @@ Public Class FreeDelete
             End While
             If Parar Then Exit For
             ' Progress checkpoint for pass Current of Total. The step shrinks from pass to pass
-            ' while A is carried over, so each pass moves A through its own share of 100. For a
-            ' 900-byte file and 3 passes: pass 1 steps by 27 and takes A from 1 to 34. Pass 2
-            ' steps by 13.5 and takes it from 34 to 67. Pass 3 steps by 9 and takes it from 67 to
-            ' 100.
-            If CInt(I) = CInt((Archivo.Length / (100 / Total * Current)) * A) Then
-                A = A + 1
-                RaiseEvent Proceso(A)
+            ' while Contador is carried over, so each pass moves Contador through its own share of
+            ' 100. For a 900-byte file and 3 passes: pass 1 steps by 27 and takes Contador from 1 to
+            ' 34. Pass 2 steps by 13.5 and takes it from 34 to 67. Pass 3 steps by 9 and takes it
+            ' from 67 to 100.
+            If CInt(I) = CInt((Archivo.Length / (100 / Total * Current)) * Contador) Then
+                Contador = Contador + 1
+                RaiseEvent Proceso(Contador)
                 Application.DoEvents()
             End If
         Next
