@@ -231,7 +231,6 @@ Public Class FreeDelete
         Try
             ReDim ByteArray(Archivo.Length - 1)
             Dim Contador As Byte = 1
-            Dim Temporal As Long = 0
             RaiseEvent Proceso(0)
             Application.DoEvents()
             ' Each pass fills the buffer, writes it over the file and then takes a fresh zeroed
@@ -260,7 +259,6 @@ Public Class FreeDelete
                         ' ReDim without Preserve gives a new zeroed array of the same size, and
                         ' the next pass sets every element of it.
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 2
 
@@ -278,7 +276,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 3
 
@@ -296,7 +293,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                 End Select
             Next
@@ -329,7 +325,6 @@ Public Class FreeDelete
         Try
             ReDim ByteArray(Archivo.Length - 1)
             Dim Contador As Byte = 1
-            Dim Temporal As Long = 0
             RaiseEvent Proceso(0)
             Application.DoEvents()
             For X As Long = 1 To 3
@@ -350,7 +345,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 2
 
@@ -368,7 +362,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 3
 
@@ -376,7 +369,6 @@ Public Class FreeDelete
                         If RandomBuffer(3, X, Contador) Then Exit Try
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                 End Select
             Next
@@ -408,7 +400,6 @@ Public Class FreeDelete
         Try
             ReDim ByteArray(Archivo.Length - 1)
             Dim Contador As Byte = 1
-            Dim Temporal As Long = 0
             RaiseEvent Proceso(0)
             Application.DoEvents()
             For X As Long = 1 To 3
@@ -429,7 +420,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 2
 
@@ -447,7 +437,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 3
 
@@ -465,7 +454,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                 End Select
             Next
@@ -498,7 +486,6 @@ Public Class FreeDelete
             ' No ReDim is needed before the loop: pass 1 is random, and RandomBuffer allocates
             ' ByteArray itself.
             Dim Contador As Byte = 1
-            Dim Temporal As Long = 0
             RaiseEvent Proceso(0)
             Application.DoEvents()
             For X As Long = 1 To 3
@@ -508,7 +495,6 @@ Public Class FreeDelete
                         If RandomBuffer(3, X, Contador) Then Exit Try
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 2
 
@@ -526,7 +512,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 3
 
@@ -544,7 +529,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                 End Select
             Next
@@ -577,7 +561,6 @@ Public Class FreeDelete
         Try
             ReDim ByteArray(Archivo.Length - 1)
             Dim Contador As Byte = 1
-            Dim Temporal As Long = 0
             RaiseEvent Proceso(0)
             Application.DoEvents()
             For X As Long = 1 To 7
@@ -601,7 +584,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 2
 
@@ -619,7 +601,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 3
 
@@ -637,7 +618,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 4
 
@@ -655,7 +635,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 5
 
@@ -673,7 +652,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 6
 
@@ -691,7 +669,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 7
 
@@ -709,7 +686,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                 End Select
             Next
@@ -742,7 +718,6 @@ Public Class FreeDelete
         Try
             ReDim ByteArray(Archivo.Length - 1)
             Dim Contador As Byte = 1
-            Dim Temporal As Long = 0
             RaiseEvent Proceso(0)
             Application.DoEvents()
             For X As Long = 1 To 7
@@ -763,7 +738,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 2
 
@@ -781,7 +755,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 3
 
@@ -799,7 +772,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 4
 
@@ -817,7 +789,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 5
 
@@ -835,7 +806,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 6
 
@@ -853,14 +823,12 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 7
 
                         If RandomBuffer(7, 7, Contador) Then Exit Try
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                 End Select
             Next
@@ -892,7 +860,6 @@ Public Class FreeDelete
         Try
             ReDim ByteArray(Archivo.Length - 1)
             Dim Contador As Byte = 1
-            Dim Temporal As Long = 0
             RaiseEvent Proceso(0)
             Application.DoEvents()
             For X As Long = 1 To 7
@@ -913,7 +880,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 2
 
@@ -931,7 +897,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 3
 
@@ -940,14 +905,12 @@ Public Class FreeDelete
                         If RandomBuffer(7, X, Contador) Then Exit Try
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 4
 
                         If RandomBuffer(7, X, Contador) Then Exit Try
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 5
 
@@ -965,7 +928,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 6
 
@@ -983,14 +945,12 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 7
 
                         If RandomBuffer(7, X, Contador) Then Exit Try
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                 End Select
             Next
@@ -1021,7 +981,6 @@ Public Class FreeDelete
         Try
             ReDim ByteArray(Archivo.Length - 1)
             Dim Contador As Byte = 1
-            Dim Temporal As Long = 0
             RaiseEvent Proceso(0)
             Application.DoEvents()
             For X As Long = 1 To 7
@@ -1042,7 +1001,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 2
 
@@ -1060,7 +1018,6 @@ Public Class FreeDelete
                         Next
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 3
 
@@ -1069,35 +1026,30 @@ Public Class FreeDelete
                         If RandomBuffer(7, X, Contador) Then Exit Try
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 4
 
                         If RandomBuffer(7, X, Contador) Then Exit Try
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 5
 
                         If RandomBuffer(7, X, Contador) Then Exit Try
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 6
 
                         If RandomBuffer(7, X, Contador) Then Exit Try
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                     Case 7
 
                         If RandomBuffer(7, X, Contador) Then Exit Try
                         EscribeBuffer(Ruta, ByteArray)
                         ReDim ByteArray(Archivo.Length - 1)
-                        Temporal = 0
 
                 End Select
             Next
