@@ -17,7 +17,7 @@ Public Class TestNetwork
         Dispose()
         Run("ip netns add mac-scanner-test")
         Run("ip link add msctest0 type veth peer name eth0 netns mac-scanner-test")
-        Run("ip addr add 10.213.47.1/24 dev msctest0 && ip link set msctest0 up")
+        Run("ip addr add " & Range & "/24 dev msctest0 && ip link set msctest0 up")
         Run("ip netns exec mac-scanner-test sh -c 'ip addr add " & HostAddress & "/24 dev eth0 && ip link set eth0 up'")
         HostMac = Run("ip netns exec mac-scanner-test cat /sys/class/net/eth0/address").Trim()
         IO.File.AppendAllText("/etc/hosts", HostsLine & vbLf)
